@@ -1,0 +1,69 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class JobTests
+    Implements IDisposable
+
+    Private ReadOnly WorkDir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly StartDir As String = Environment.CurrentDirectory
+    Private MessageBoxes As Integer
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(WorkDir)
+        IO.File.WriteAllText(IO.Path.Combine(WorkDir, "wins.txt"), "7" & vbLf & "12" & vbLf)
+        Environment.CurrentDirectory = WorkDir
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            open.Close()
+        Next
+        ' Takes the quit message that Application.Exit leaves behind, so the next message loop runs.
+        Application.DoEvents()
+        Environment.CurrentDirectory = StartDir
+    End Sub
+
+    ' Closes every message box that opens, the way a user dismisses it.
+    Private Function DismissMessageBoxes() As Timer
+        Dim dismisser As New Timer With {.Interval = 200}
+        AddHandler dismisser.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Not TypeOf open Is Global.Game.Form1 AndAlso Not TypeOf open Is Global.Game.Game Then
+                        MessageBoxes += 1
+                        open.Close()
+                    End If
+                Next
+            End Sub
+        dismisser.Start()
+        Return dismisser
+    End Function
+
+    Private Shared Sub PumpFor(milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsMenuWithArtAndButtons()
+        Dim menu As Form = Nothing, pictures As Integer, buttons As String() = Nothing
+        Dim closer As New Timer With {.Interval = 1000}
+        AddHandler closer.Tick,
+            Sub()
+                closer.Stop()
+                menu = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible)
+                pictures = menu.Controls.OfType(Of PictureBox).Count(Function(p) p.Image IsNot Nothing)
+                buttons = menu.Controls.OfType(Of Button).Select(Function(b) b.Text).ToArray()
+                menu.Close()
+            End Sub
+        closer.Start()
+        GetType(Global.Game.Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+
+        Assert.IsType(Of Global.Game.Form1)(menu)
+        Assert.Equal("Game", menu.Text)
+        Assert.Equal(6, pictures)
+        Assert.Equal({"Disconnect", "Credits/Discord", "Play"}, buttons)
+    End Sub
+End Class
