@@ -66,4 +66,35 @@ Public Class JobTests
         Assert.Equal(6, pictures)
         Assert.Equal({"Disconnect", "Credits/Discord", "Play"}, buttons)
     End Sub
+
+    <Fact>
+    Public Sub PlayShowsGameHidesMenuAndFillsHealth()
+        Dim menu = Global.Game.My.MyProject.Forms.Form1
+        menu.Show()
+        menu.playButton.PerformClick()
+
+        Dim shown = Global.Game.My.MyProject.Forms.Game
+        Assert.True(shown.Visible)
+        Assert.False(menu.Visible)
+        Assert.Equal(100, shown.HealthValue.Value)
+    End Sub
+
+    <Fact>
+    Public Sub GameShowsFirstLineOfWinsTxt()
+        Dim window As New Global.Game.Game()
+        window.Show()
+        Assert.Equal("7", window.Wins.Text)
+        Assert.True(window.Timer1.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ForwardAndBackwardMovePlayer()
+        Dim window As New Global.Game.Game()
+        window.Show()
+        Dim startX = window.Player.Left
+        window.Button1.PerformClick()
+        Assert.Equal(startX + 100, window.Player.Left)
+        window.Button2.PerformClick()
+        Assert.Equal(startX, window.Player.Left)
+    End Sub
 End Class
