@@ -97,4 +97,47 @@ Public Class JobTests
         window.Button2.PerformClick()
         Assert.Equal(startX, window.Player.Left)
     End Sub
+
+    <Fact>
+    Public Sub CreditsOpensInviteInBrowser()
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "../../../../stubs"))
+        Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Dim menu As New Global.Game.Form1()
+        menu.Show()
+        menu.creditsButton.PerformClick()
+
+        Dim log = IO.Path.Combine(WorkDir, "browser.log")
+        For tries = 1 To 50
+            If IO.File.Exists(log) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("https://chat.example/invite", IO.File.ReadAllText(log).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub DisconnectShowsMessageThenEnds()
+        Dim menu As New Global.Game.Form1()
+        menu.Show()
+        Using DismissMessageBoxes()
+            menu.quitButton.PerformClick()
+        End Using
+        Assert.Equal(1, MessageBoxes)
+        Assert.Empty(Application.OpenForms)
+    End Sub
+
+    <Fact>
+    Public Sub TimerEndsGameOnlyAtZeroHealth()
+        Dim window As New Global.Game.Game()
+        window.Show()
+        Using DismissMessageBoxes()
+            PumpFor(500)
+            Assert.Equal(0, MessageBoxes)
+            Assert.True(window.Visible)
+
+            GetType(Global.Game.Game).GetField("Health", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(window, 0)
+            PumpFor(1000)
+        End Using
+        Assert.Equal(1, MessageBoxes)
+        Assert.Empty(Application.OpenForms)
+    End Sub
 End Class
