@@ -20,6 +20,7 @@ Public Class JobTests
         ' Takes the quit message that Application.Exit leaves behind, so the next message loop runs.
         Application.DoEvents()
         Environment.CurrentDirectory = StartDir
+        IO.Directory.Delete(WorkDir, True)
     End Sub
 
     ' Closes every message box that opens, the way a user dismisses it.
@@ -108,7 +109,7 @@ Public Class JobTests
 
         Dim log = IO.Path.Combine(WorkDir, "browser.log")
         For tries = 1 To 50
-            If IO.File.Exists(log) Then Exit For
+            If IO.File.Exists(log) AndAlso New IO.FileInfo(log).Length > 0 Then Exit For
             Threading.Thread.Sleep(100)
         Next
         Assert.Equal("https://chat.example/invite", IO.File.ReadAllText(log).Trim())
