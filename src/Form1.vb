@@ -12,6 +12,7 @@ Public Class Form1
     Private Sub playButton_Click(sender As Object, e As EventArgs) Handles playButton.Click
         Game.Show()
         Me.Hide()
+        AddHandler Game.FormClosed, Sub() Me.Close()
         Game.HealthValue.Value = 100
     End Sub
 

@@ -10,9 +10,13 @@ Public Class Game
         Dim Record As IO.StreamReader
         Dim WinsT As String
         ' The relative path is resolved against the working directory, and only the first line is
-        ' shown as the win count.
-        Record = My.Computer.FileSystem.OpenTextFileReader("wins.txt")
-        WinsT = Record.ReadLine
+        ' shown as the win count; with no file yet, as on a first run, the count is 0.
+        WinsT = "0"
+        If My.Computer.FileSystem.FileExists("wins.txt") Then
+            Record = My.Computer.FileSystem.OpenTextFileReader("wins.txt")
+            WinsT = Record.ReadLine
+            Record.Close()
+        End If
         Wins.Text = WinsT
     End Sub
 

@@ -78,6 +78,10 @@ Public Class JobTests
         Assert.True(shown.Visible)
         Assert.False(menu.Visible)
         Assert.Equal(100, shown.HealthValue.Value)
+
+        ' Closing the game window with its close box ends the program, as the menu stays hidden.
+        shown.Close()
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
@@ -86,6 +90,12 @@ Public Class JobTests
         window.Show()
         Assert.Equal("7", window.Wins.Text)
         Assert.True(window.Timer1.Enabled)
+
+        ' A first run, with no wins.txt yet, loads the window with no wins.
+        IO.File.Delete("wins.txt")
+        Dim firstRun As New Global.Game.Game()
+        firstRun.Show()
+        Assert.Equal("0", firstRun.Wins.Text)
     End Sub
 
     <Fact>
